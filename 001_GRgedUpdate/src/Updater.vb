@@ -1,0 +1,75 @@
+Imports Microsoft.Win32
+Imports System.Net
+Imports System.IO
+
+Public Class Updater
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim buffer As Byte() = New Byte(1023) {}
+        Dim app As New Process
+
+        If My.Application.CommandLineArgs.Count = 1 Then
+            If My.Application.CommandLineArgs(0) = "/STUBS" Then
+                Call updateStubs()
+                ProgressBar1.Value = 100
+                MessageBox.Show("Update completed!", "Done!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Application.Exit()
+                Exit Sub
+            End If
+        End If
+
+        Me.Show()
+        Application.DoEvents()
+        Dim ftp As WebRequest = WebRequest.Create("http://updates.example/GRged/GRged-Setup.exe")
+        Dim resp As WebResponse = ftp.GetResponse
+        Dim so As System.IO.Stream = resp.GetResponseStream()
+        ProgressBar1.Maximum = resp.ContentLength
+        ProgressBar1.Value = 0
+        Dim ic, intCounter As Integer
+        intCounter = 0
+
+        Dim sw As System.IO.Stream = System.IO.File.Create(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\GRged-Setup.exe")
+        Do
+            ic = so.Read(buffer, 0, 1024)
+            If ic <= 0 Then
+                Exit Do
+            End If
+            sw.Write(buffer, 0, ic)
+            intCounter += 1024
+            If intCounter < ProgressBar1.Maximum Then
+                ProgressBar1.Value = intCounter
+            End If
+            Application.DoEvents()
+        Loop
+        so.Close()
+        sw.Close()
+        sw.Dispose()
+        sw = Nothing
+        app.StartInfo.WorkingDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+        app.StartInfo.FileName = "GRged-setup.exe"
+        app.StartInfo.UseShellExecute = True
+        app.StartInfo.Verb = "runas"
+        app.Start()
+        Application.Exit()
+    End Sub
+
+    Private Sub updateStubs()
+        Dim strURL As String = getWebContent("http://updates.example/GRged/GRstubs.js")
+        Dim fs As New StreamWriter(String.Format("{0}\JScript\GRstubs.js", My.Application.Info.DirectoryPath))
+        fs.Write(strURL)
+        fs.Close()
+        fs.Dispose()
+        fs = Nothing
+    End Sub
+
+    Private Function getWebContent(ByVal url As String) As String
+        Dim r As WebRequest = WebRequest.Create(url)
+        Dim resp As WebResponse = r.GetResponse
+        Dim ss As Stream = resp.GetResponseStream()
+        Dim sr As StreamReader = New StreamReader(ss)
+        Dim p As String = sr.ReadToEnd
+        sr.Close()
+        sr.Dispose()
+        sr = Nothing
+        Return p
+    End Function
+End Class
