@@ -45,7 +45,7 @@ Public Class Updater
         sw.Dispose()
         sw = Nothing
         app.StartInfo.WorkingDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
-        app.StartInfo.FileName = "GRged-setup.exe"
+        app.StartInfo.FileName = app.StartInfo.WorkingDirectory & "\GRged-Setup.exe"
         app.StartInfo.UseShellExecute = True
         app.StartInfo.Verb = "runas"
         app.Start()
