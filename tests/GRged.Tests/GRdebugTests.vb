@@ -6,7 +6,7 @@ Public Class GRdebugTests
     Public Sub Start_OpensMainWindow()
         Dim program As New Process
         program.StartInfo.FileName = "mono"
-        program.StartInfo.Arguments = """" & GetType(GRged).Assembly.Location & """"
+        program.StartInfo.Arguments = """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GRged.exe") & """"
         program.StartInfo.UseShellExecute = False
         program.Start()
         Try
