@@ -19,29 +19,33 @@ Public Class Updater
 
         Me.Show()
         Application.DoEvents()
-        Dim ftp As WebRequest = WebRequest.Create("http://updates.example/GRged/GRged-Setup.exe")
+        Dim ftp As WebRequest = WebRequest.Create("https://updates.example/GRged/GRged-Setup.exe")
         Dim resp As WebResponse = ftp.GetResponse
         Dim so As System.IO.Stream = resp.GetResponseStream()
-        ProgressBar1.Maximum = resp.ContentLength
+        ProgressBar1.Maximum = Math.Max(resp.ContentLength, 0)
         ProgressBar1.Value = 0
         Dim ic, intCounter As Integer
         intCounter = 0
 
         Dim sw As System.IO.Stream = System.IO.File.Create(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\GRged-Setup.exe")
-        Do
-            ic = so.Read(buffer, 0, 1024)
-            If ic <= 0 Then
-                Exit Do
-            End If
-            sw.Write(buffer, 0, ic)
-            intCounter += 1024
-            If intCounter < ProgressBar1.Maximum Then
-                ProgressBar1.Value = intCounter
-            End If
-            Application.DoEvents()
-        Loop
-        so.Close()
-        sw.Close()
+        Try
+            Do
+                ic = so.Read(buffer, 0, 1024)
+                If ic <= 0 Then
+                    Exit Do
+                End If
+                sw.Write(buffer, 0, ic)
+                intCounter += ic
+                If intCounter < ProgressBar1.Maximum Then
+                    ProgressBar1.Value = intCounter
+                End If
+                Application.DoEvents()
+            Loop
+        Finally
+            so.Close()
+            sw.Close()
+            resp.Close()
+        End Try
         sw.Dispose()
         sw = Nothing
         app.StartInfo.WorkingDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
@@ -53,7 +57,7 @@ Public Class Updater
     End Sub
 
     Private Sub updateStubs()
-        Dim strURL As String = getWebContent("http://updates.example/GRged/GRstubs.js")
+        Dim strURL As String = getWebContent("https://updates.example/GRged/GRstubs.js")
         Dim fs As New StreamWriter(String.Format("{0}\JScript\GRstubs.js", My.Application.Info.DirectoryPath))
         fs.Write(strURL)
         fs.Close()

@@ -30,8 +30,11 @@ Public Class GRdebug
             ' The folder must hold GRged-Settings.xml, or the reader throws.
             reader = New System.IO.StreamReader(String.Format( _
                 "{0}\GRged-Settings.xml", m_folder))
-            m_settings = CType(xserialiser.Deserialize(reader), RunSettings)
-            reader.Close()
+            Try
+                m_settings = CType(xserialiser.Deserialize(reader), RunSettings)
+            Finally
+                reader.Close()
+            End Try
             reader.Dispose()
             reader = Nothing
 
@@ -79,8 +82,11 @@ Public Class GRdebug
         ByVal sender As System.Object, _
         ByVal e As System.EventArgs) _
         Handles btnApply.Click
-        ' A stage must be selected, since Enum.Parse throws on Nothing. Choosing Idle leaves
-        ' RunSettings.Current unchanged.
+        ' Apply waits for a chosen stage, and for a loaded dump for any stage but Idle. Choosing Idle
+        ' leaves RunSettings.Current unchanged.
+        If cboStage.SelectedItem Is Nothing OrElse (m_settings Is Nothing AndAlso getStage(CStr(cboStage.SelectedItem)) <> RunSettings.WorkflowStageEnum.Idle) Then
+            Exit Sub
+        End If
         If getStage(CStr(cboStage.SelectedItem)) <> RunSettings.WorkflowStageEnum.Idle Then
             RunSettings.Current = m_settings
             ' Stores the stage before the selected one, so picking the enum value 3 saves 2 in

@@ -98,6 +98,22 @@ Public Class GRdebugTests
         Assert.Equal(RunSettings.WorkflowStageEnum.Idle, current.WorkflowStage)
     End Sub
 
+    <Theory>
+    <InlineData(Nothing)>
+    <InlineData("Cached")>
+    Public Sub Apply_WithoutStageOrDump_WaitsAndChangesNothing(ByVal stage As String)
+        Dim current As New RunSettings
+        RunSettings.Current = current
+        Using main As New GRged
+            inDebugWindow(main, Sub(debugWindow)
+                                    debugWindow.cboStage.SelectedItem = stage
+                                    debugWindow.btnApply.PerformClick()
+                                    Assert.True(debugWindow.Visible)
+                                End Sub)
+        End Using
+        Assert.Same(current, RunSettings.Current)
+    End Sub
+
     ' Loads a run saved at savedStage, chooses the stage in the Debug window and applies it.
     Private Shared Function apply(ByVal savedStage As RunSettings.WorkflowStageEnum, ByVal stage As RunSettings.WorkflowStageEnum) As GRdebug
         Dim folder As String = writeRun(savedStage)
