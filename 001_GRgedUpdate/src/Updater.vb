@@ -70,8 +70,12 @@ Public Class Updater
         Dim resp As WebResponse = r.GetResponse
         Dim ss As Stream = resp.GetResponseStream()
         Dim sr As StreamReader = New StreamReader(ss)
-        Dim p As String = sr.ReadToEnd
-        sr.Close()
+        Dim p As String
+        Try
+            p = sr.ReadToEnd
+        Finally
+            sr.Close()
+        End Try
         sr.Dispose()
         sr = Nothing
         Return p
