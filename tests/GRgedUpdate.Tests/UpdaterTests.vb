@@ -54,7 +54,7 @@ Public Class UpdaterTests
     ' The updater's own build folder, which holds the JScript folder that its build lays out.
     Private Function updaterFolder() As String
         Dim bin As New DirectoryInfo(m_here)
-        Return Path.Combine(bin.Parent.Parent.Parent.Parent.Parent.FullName, "001_GRgedUpdate", "src", "bin", bin.Parent.Name, bin.Name)
+        Return Path.Combine(bin.Parent.Parent.Parent.Parent.Parent.FullName, "GRgedUpdate", "src", "bin", bin.Parent.Name, bin.Name)
     End Function
 
     ' Starts a program with mono, with m_config as its ApplicationData folder.
