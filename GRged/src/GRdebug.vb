@@ -22,7 +22,7 @@ Public Class GRdebug
             m_folder = fldBrowse.SelectedPath
             Dim xserialiser As XmlSerializer
             Dim reader As System.IO.StreamReader
-            Dim ps As String
+            Dim id As String
 
             Dim ex As Exclusion
 
@@ -47,10 +47,10 @@ Public Class GRdebug
             m_mainForm.chkPreview.Checked = m_settings.IncludeDescendants
             m_mainForm.lstExclusions.Items.Clear()
             ' Only IDs are saved, so each ID also serves as the display name.
-            For Each ps In m_settings.Exclusions
+            For Each id In m_settings.Exclusions
                 ex = New Exclusion
-                ex.DisplayName = ps
-                ex.RelativeID = ps
+                ex.DisplayName = id
+                ex.RelativeID = id
                 m_mainForm.lstExclusions.Items.Add(ex)
             Next
             ' The combo holds enum names from GRdebug_Load, so the saved stage is matched by its
@@ -95,9 +95,9 @@ Public Class GRdebug
         End If
         ' The offline data file is read only for stages past GedArchived with Use Web cleared.
         If getStage(CStr(cboStage.SelectedItem)) > RunSettings.WorkflowStageEnum.GedArchived And Not chkUseWeb.Checked Then
-            Dim nd As New GRdata
-            nd.ReadXml(String.Format("{0}\GRged-Data.xml", m_folder))
-            Database.Data = nd
+            Dim data As New GRdata
+            data.ReadXml(String.Format("{0}\GRged-Data.xml", m_folder))
+            Database.Data = data
             ' For stages before ToDatabase these four tables are emptied, and AcceptChanges leaves
             ' them with no pending changes.
             If getStage(CStr(cboStage.SelectedItem)) < RunSettings.WorkflowStageEnum.ToDatabase Then
