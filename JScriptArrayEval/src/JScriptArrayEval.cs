@@ -13,27 +13,27 @@ public class JScriptArrayEval : Microsoft.JScript.INeedEngine
     [JSFunction(JSFunctionAttributeEnum.HasStackFrame)]
     public virtual System.Collections.ArrayList Evaluate(string evalString)
     {
-        System.Collections.ArrayList returnValueishacked = null;
+        System.Collections.ArrayList returnValue = null;
         StackFrame.PushStackFrameForMethod(this, new JSLocalField[] {new JSLocalField("evalString", typeof(string).TypeHandle, 0), new JSLocalField("return value", typeof(ArrayList).TypeHandle, 1)}, ((INeedEngine)this).GetEngine());
         try
         {
             object[] stackFrame = ((StackFrame)(((INeedEngine)this).GetEngine().ScriptObjectStackTop())).localVars;
             stackFrame[0] = evalString;
-            stackFrame[1] = returnValueishacked;
+            stackFrame[1] = returnValue;
             ArrayList ret = (ArrayList)(Microsoft.JScript.Eval.JScriptEvaluate(evalString, ((INeedEngine)this).GetEngine()));
             stackFrame = ((StackFrame)(((INeedEngine)this).GetEngine().ScriptObjectStackTop())).localVars;
             evalString = Microsoft.JScript.Convert.ToString(stackFrame[0], true);
-            returnValueishacked = (ArrayList)(stackFrame[1]);
-            returnValueishacked = ret;
+            returnValue = (ArrayList)(stackFrame[1]);
+            returnValue = ret;
             stackFrame = ((StackFrame)(((INeedEngine)this).GetEngine().ScriptObjectStackTop())).localVars;
             stackFrame[0] = evalString;
-            stackFrame[1] = returnValueishacked;
+            stackFrame[1] = returnValue;
         }
         finally
         {
             ((INeedEngine)this).GetEngine().PopScriptObject();
         }
-        return returnValueishacked;
+        return returnValue;
     }
     
     private void InitializeInstance()
